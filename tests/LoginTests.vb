@@ -1,0 +1,62 @@
+Imports System.Data.SQLite
+
+Public Class LoginTests
+    Inherits Ui
+
+    Private Function StartLogin() As Login
+        Dim f As New Login
+        f.Show()
+        Return f
+    End Function
+
+    <Fact>
+    Public Sub StartFillsTheFieldsFromTheFilesAndShowsTheTrial()
+        File.WriteAllText("my_call.txt", "YB1ABC")
+        File.WriteAllText("my_grid.txt", "OI33jq")
+        File.WriteAllText("kegiatan.txt", "Contest")
+        File.WriteAllText("home_call.txt", "YB0XYZ")
+        Dim f = StartLogin()
+        Assert.Equal({"YB1ABC", "OI33jq", "Contest", "YB0XYZ"}, {f.TxtCallSign.Text, f.TxtGrid.Text, f.RtbKegiatan.Text, f.TxtHomeCall.Text})
+        Assert.StartsWith("Masa Free Premium tersisa :", Assert.Single(Shown))
+    End Sub
+
+    <Fact>
+    Public Sub EnterSavesTheFilesCreatesTheLogAndListsIt()
+        Dim f = StartLogin()
+        f.TxtCallSign.Text = "YB1ABC"
+        f.TxtGrid.Text = "OI33jq"
+        f.RtbKegiatan.Text = "Contest"
+        f.TxtHomeCall.Text = "YB0XYZ"
+        Dim listed As New List(Of String)
+        OnDialog = Sub(d) listed.AddRange(CType(d, QSO_List).LvQSO.Items.Cast(Of ListViewItem).Select(Function(i) i.SubItems(1).Text))
+        f.BtnOK.PerformClick()
+        Assert.Equal({"YB1ABC", "OI33jq", "Contest", "YB0XYZ"}, {"my_call.txt", "my_grid.txt", "kegiatan.txt", "home_call.txt"}.Select(AddressOf File.ReadAllText))
+        Assert.Contains("Database YB1ABC is ready !!", Shown)
+        Assert.Empty(listed)
+        Assert.True(f.Visible)
+
+        Using cn As New SQLiteConnection(cnString)
+            cn.Open()
+            Dim cmd As New SQLiteCommand("INSERT INTO qso_YB1ABC (date_qso, callsign, band) VALUES (@d, @c, '20m')", cn)
+            cmd.Parameters.AddWithValue("@d", "20261215103000")
+            cmd.Parameters.AddWithValue("@c", "YC2XYZ")
+            cmd.ExecuteNonQuery()
+        End Using
+        f.BtnOK.PerformClick()
+        Assert.Equal({"YC2XYZ"}, listed)
+    End Sub
+
+    <Fact>
+    Public Sub AboutUsShowsTheTitleAndVersionAndCloses()
+        Dim f = StartLogin()
+        Dim labels As String() = Nothing
+        OnDialog = Sub(d)
+                       Dim about = CType(d, QSO_AboutUs)
+                       labels = {about.LblTitle.Text, about.LblVersion.Text}
+                       about.BtnClose.PerformClick()
+                   End Sub
+        f.BtnAboutUs.PerformClick()
+        Assert.Equal({QsoLog.My.Application.Info.Title, "Version " & QsoLog.My.Application.Info.Version.ToString}, labels)
+        Assert.True(f.Visible)
+    End Sub
+End Class

@@ -1,0 +1,55 @@
+Imports System.Reflection
+''' <summary>
+''' Gives each test its own working folder, and closes the message boxes and dialogs that a job
+''' opens from a WinForms timer, keeping what each one showed.
+''' </summary>
+Public MustInherit Class Ui
+    Implements IDisposable
+
+    Protected ReadOnly Folder As String = Path.Combine(Path.GetTempPath(), "qsolog-" & Guid.NewGuid().ToString("N"))
+    ''' <summary>The texts of the message boxes closed so far, in order.</summary>
+    Protected ReadOnly Shown As New List(Of String)
+    ''' <summary>The answer a message box gets; OK and Yes close it on its first button.</summary>
+    Protected Answer As DialogResult = DialogResult.Yes
+    ''' <summary>Called with each other dialog before it is closed.</summary>
+    Protected OnDialog As Action(Of Form)
+    Private ReadOnly seen As New HashSet(Of Form)
+    Private WithEvents timer As New Timer With {.Interval = 200}
+
+    Protected Sub New()
+        IO.Directory.CreateDirectory(Folder)
+        Environment.CurrentDirectory = Folder
+        QSO_Module.directory = Folder
+        konek_internet = False
+        timer.Start()
+    End Sub
+
+    Private Sub Tick(sender As Object, e As EventArgs) Handles timer.Tick
+        seen.RemoveWhere(Function(f) Not f.Visible)
+        For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
+            ' A dialog is taken on the tick after the one that first sees it, once its modal loop runs.
+            If Not f.Modal OrElse Not f.Visible OrElse seen.Add(f) Then Continue For
+            seen.Remove(f)
+            Dim text = f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
+            If text IsNot Nothing Then
+                Shown.Add(CStr(text.GetValue(f)))
+                f.DialogResult = Answer
+            Else
+                OnDialog?.Invoke(f)
+                f.Close()
+            End If
+        Next
+    End Sub
+
+    ''' <summary>Raises a control's event as the user's action would, through its OnXxx method.</summary>
+    Protected Shared Sub Raise(c As Control, onEvent As String, e As EventArgs)
+        c.GetType().GetMethod(onEvent, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {e})
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        timer.Dispose()
+        For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
+            f.Dispose()
+        Next
+    End Sub
+End Class
