@@ -27,8 +27,8 @@ Public Class LoginTests
         f.TxtGrid.Text = "OI33jq"
         f.RtbKegiatan.Text = "Contest"
         f.TxtHomeCall.Text = "YB0XYZ"
-        Dim listed As New List(Of String)
-        OnDialog = Sub(d) listed.AddRange(CType(d, QSO_List).LvQSO.Items.Cast(Of ListViewItem).Select(Function(i) i.SubItems(1).Text))
+        Dim listed As String() = Nothing
+        OnDialog = Sub(d) listed = CType(d, QSO_List).LvQSO.Items.Cast(Of ListViewItem).Select(Function(i) i.SubItems(1).Text).ToArray()
         f.BtnOK.PerformClick()
         Assert.Equal({"YB1ABC", "OI33jq", "Contest", "YB0XYZ"}, {"my_call.txt", "my_grid.txt", "kegiatan.txt", "home_call.txt"}.Select(AddressOf File.ReadAllText))
         Assert.Contains("Database YB1ABC is ready !!", Shown)
@@ -42,6 +42,10 @@ Public Class LoginTests
             cmd.Parameters.AddWithValue("@c", "YC2XYZ")
             cmd.ExecuteNonQuery()
         End Using
+        f.TxtCallSign.Text = "YD3DEF"
+        f.BtnOK.PerformClick()
+        Assert.Empty(listed)
+        f.TxtCallSign.Text = "YB1ABC"
         f.BtnOK.PerformClick()
         Assert.Equal({"YC2XYZ"}, listed)
     End Sub
