@@ -294,7 +294,8 @@ Friend Class QSO_Data
 
     ''' <summary>
     ''' The country is worked out offline first. Online, ORARI is tried first and QRZ only when
-    ''' ORARI has no match. dxportable is queried in every online case.
+    ''' ORARI has no match. dxportable is queried in every online case. Offline, the own call book
+    ''' CallBookNew.txt is searched instead.
     ''' </summary>
     Private Sub TxtCallsign_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TxtCallsign.LostFocus
         If TxtCallsign.Text = "" Then
@@ -312,6 +313,8 @@ Friend Class QSO_Data
 
                 Search_dxportable()
 
+            Else
+                Search_New()
             End If
         End If
 

@@ -41,15 +41,30 @@ Public MustInherit Class Ui
         Next
     End Sub
 
+    ''' <summary>
+    ''' Enters the log of a call from Login, as a user does: it sets the active call and creates its
+    ''' table. The log window it opens is closed.
+    ''' </summary>
+    Protected Sub LogIn(callsign As String, Optional grid As String = "OI33jq")
+        Using f As New Login
+            f.Show()
+            f.TxtCallSign.Text = callsign
+            f.TxtGrid.Text = grid
+            f.RtbKegiatan.Text = "Contest"
+            f.BtnOK.PerformClick()
+        End Using
+        Shown.Clear()
+    End Sub
+
     ''' <summary>Raises a control's event as the user's action would, through its OnXxx method.</summary>
     Protected Shared Sub Raise(c As Control, onEvent As String, e As EventArgs)
         c.GetType().GetMethod(onEvent, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {e})
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
-        timer.Dispose()
         For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
             f.Dispose()
         Next
+        timer.Dispose()
     End Sub
 End Class
