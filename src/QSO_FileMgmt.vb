@@ -29,8 +29,9 @@ Public Class QSO_FileMgmt
                 ' Grid rows keep the path relative to the scanned root, subfolders included,
                 ' because the search is recursive. For example, with ScanFolder "C:\Log",
                 ' "C:\Log_ADIF\2020\a.ADI" becomes "2020\a.ADI". Delete, open and copy rebuild the
-                ' full path by putting the same root back in front.
-                Dim row_filename = file_.Replace(ScanFolder & "_ADIF\", "")
+                ' full path by putting the same root back in front. The root is written with the
+                ' platform's separator, the one the search returns.
+                Dim row_filename = file_.Replace((ScanFolder & "_ADIF\").Replace("\", IO.Path.DirectorySeparatorChar), "")
                 DGV_ADIF.Rows.Add(row_filename)
             Next
         Catch ex As Exception
@@ -40,7 +41,7 @@ Public Class QSO_FileMgmt
             For Each file2 As String In My.Computer.FileSystem.GetFiles(ScanFolder & "_" & folder_qsl, FileIO.SearchOption.SearchAllSubDirectories, "*.JPG")
                 Dim file2_ As String
                 file2_ = file2
-                Dim row_filename = file2_.Replace(ScanFolder & "_" & folder_qsl & "\", "")
+                Dim row_filename = file2_.Replace((ScanFolder & "_" & folder_qsl & "\").Replace("\", IO.Path.DirectorySeparatorChar), "")
                 DGV_EQSL.Rows.Add(row_filename)
             Next
         Catch ex As Exception
@@ -51,7 +52,7 @@ Public Class QSO_FileMgmt
             For Each file As String In My.Computer.FileSystem.GetFiles(directory, FileIO.SearchOption.SearchAllSubDirectories, "h_*.JPG")
                 Dim file_ As String
                 file_ = file
-                Dim row_filename = file_.Replace(directory & "\", "")
+                Dim row_filename = file_.Replace((directory & "\").Replace("\", IO.Path.DirectorySeparatorChar), "")
                 Dgv_QSL.Rows.Add(row_filename)
             Next
 
@@ -59,7 +60,7 @@ Public Class QSO_FileMgmt
             For Each file As String In My.Computer.FileSystem.GetFiles(directory, FileIO.SearchOption.SearchAllSubDirectories, "h_*.JPEG")
                 Dim file_ As String
                 file_ = file
-                Dim row_filename = file_.Replace(directory & "\", "")
+                Dim row_filename = file_.Replace((directory & "\").Replace("\", IO.Path.DirectorySeparatorChar), "")
                 Dgv_QSL.Rows.Add(row_filename)
             Next
 
@@ -162,7 +163,7 @@ Public Class QSO_FileMgmt
                     ' The relative path is kept at the target. For example, drive "E:\" with
                     ' folder "MYCALL" gives "E:\MYCALL\2020\a.ADI". The dialogs show progress and
                     ' ask before overwriting, and a cancel skips the file without an error.
-                    My.Computer.FileSystem.CopyFile(Path, TxtSelectedDrive.Text & TxtTargetFolder.Text & "\" & DGV_ADIF.Rows(i).Cells(0).Value, FileIO.UIOption.AllDialogs, FileIO.UICancelOption.DoNothing)
+                    FileIO.FileSystem.CopyFile(Path, TxtSelectedDrive.Text & TxtTargetFolder.Text & "\" & DGV_ADIF.Rows(i).Cells(0).Value, FileIO.UIOption.AllDialogs, FileIO.UICancelOption.DoNothing)
                 End If
             End If
         Next
@@ -170,7 +171,7 @@ Public Class QSO_FileMgmt
             If DGV_EQSL.Rows(i).Cells(1).Value = "True" Then
                 Dim Path As String = ScanFolder & "_" & folder_qsl & "\" & DGV_EQSL.Rows(i).Cells(0).Value
                 If My.Computer.FileSystem.FileExists(Path) Then
-                    My.Computer.FileSystem.CopyFile(Path, TxtSelectedDrive.Text & TxtTargetFolder.Text & "\" & DGV_EQSL.Rows(i).Cells(0).Value, FileIO.UIOption.AllDialogs, FileIO.UICancelOption.DoNothing)
+                    FileIO.FileSystem.CopyFile(Path, TxtSelectedDrive.Text & TxtTargetFolder.Text & "\" & DGV_EQSL.Rows(i).Cells(0).Value, FileIO.UIOption.AllDialogs, FileIO.UICancelOption.DoNothing)
                 End If
             End If
         Next
@@ -179,7 +180,7 @@ Public Class QSO_FileMgmt
             If Dgv_QSL.Rows(i).Cells(1).Value = "True" Then
                 Dim Path As String = directory & "\" & Dgv_QSL.Rows(i).Cells(0).Value
                 If My.Computer.FileSystem.FileExists(Path) Then
-                    My.Computer.FileSystem.CopyFile(Path, TxtSelectedDrive.Text & TxtTargetFolder.Text & "\" & Dgv_QSL.Rows(i).Cells(0).Value, FileIO.UIOption.AllDialogs, FileIO.UICancelOption.DoNothing)
+                    FileIO.FileSystem.CopyFile(Path, TxtSelectedDrive.Text & TxtTargetFolder.Text & "\" & Dgv_QSL.Rows(i).Cells(0).Value, FileIO.UIOption.AllDialogs, FileIO.UICancelOption.DoNothing)
                 End If
             End If
         Next
@@ -263,7 +264,7 @@ Public Class QSO_FileMgmt
         ' existing file of that name raises the overwrite prompt.
         Dim Path = directory & "\" & OFD_
         If My.Computer.FileSystem.FileExists(TxtSourceFolder.Text) Then
-            My.Computer.FileSystem.CopyFile(TxtSourceFolder.Text, Path, FileIO.UIOption.AllDialogs, FileIO.UICancelOption.DoNothing)
+            FileIO.FileSystem.CopyFile(TxtSourceFolder.Text, Path, FileIO.UIOption.AllDialogs, FileIO.UICancelOption.DoNothing)
         End If
     End Sub
 

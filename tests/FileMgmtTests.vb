@@ -1,0 +1,66 @@
+Imports System.Reflection
+
+Public Class FileMgmtTests
+    Inherits Ui
+
+    Private ReadOnly Nested As String = Path.Combine("2020", "a.ADI")
+
+    Public Sub New()
+        LogIn("YB1ABC")
+        folder_qsl = "eQSL"
+        For Each name In {Path.Combine("YB1ABC_ADIF", "b.ADI"), Path.Combine("YB1ABC_ADIF", Nested), Path.Combine("YB1ABC_eQSL", "c.JPG"), "h_card.JPG"}
+            IO.Directory.CreateDirectory(Path.GetDirectoryName(Path.Combine(Folder, name)))
+            File.WriteAllText(Path.Combine(Folder, name), name)
+        Next
+    End Sub
+
+    Private Function Open() As QSO_FileMgmt
+        Dim f As New QSO_FileMgmt
+        f.Show()
+        Return f
+    End Function
+
+    Private Shared Function Names(grid As DataGridView) As String()
+        Return grid.Rows.Cast(Of DataGridViewRow).Select(Function(r) CStr(r.Cells(0).Value)).OrderBy(Function(n) n).ToArray()
+    End Function
+
+    <Fact>
+    Public Sub GridsListNamesRelativeToTheirFolders()
+        Dim f = Open()
+        Assert.Equal({Nested, "b.ADI"}, Names(f.DGV_ADIF))
+        Assert.Equal({"c.JPG"}, Names(f.DGV_EQSL))
+        Assert.Equal({"h_card.JPG"}, Names(f.Dgv_QSL))
+    End Sub
+
+    <Fact>
+    Public Sub DeleteSelectedRemovesOnlyTheTickedFiles()
+        Dim f = Open()
+        Dim ticked = f.DGV_ADIF.Rows.Cast(Of DataGridViewRow).Single(Function(r) CStr(r.Cells(0).Value) = "b.ADI")
+        ticked.Cells(1).Value = True
+        f.BtnDeleteFile.PerformClick()
+        Assert.False(File.Exists(Path.Combine(Folder, "YB1ABC_ADIF", "b.ADI")))
+        Assert.True(File.Exists(Path.Combine(Folder, "YB1ABC_ADIF", Nested)))
+        Assert.Equal({True, False}, f.DGV_ADIF.Rows.Cast(Of DataGridViewRow).Select(Function(r) r.Cells(1).ReadOnly).OrderBy(Function(b) Not b))
+    End Sub
+
+    <Fact>
+    Public Sub CopySelectedKeepsTheRelativePathUnderTheTargetFolder()
+        Dim f = Open()
+        f.DGV_ADIF.Rows.Cast(Of DataGridViewRow).Single(Function(r) CStr(r.Cells(0).Value) = Nested).Cells(1).Value = True
+        f.TxtSelectedDrive.Text = Folder & Path.DirectorySeparatorChar
+        f.TxtTargetFolder.Text = "backup"
+        f.BtnCopyFile.PerformClick()
+        Assert.Equal(Path.Combine("YB1ABC_ADIF", Nested), File.ReadAllText(Path.Combine(Folder, "backup", Nested)))
+        Assert.False(File.Exists(Path.Combine(Folder, "backup", "b.ADI")))
+    End Sub
+
+    <Fact>
+    Public Sub UploadCopiesThePickedPictureIntoTheProgramFolder()
+        Dim f = Open()
+        Dim picked = Path.Combine(Folder, "YB1ABC_eQSL", "c.JPG")
+        f.OFD.FileName = picked
+        f.TxtSourceFolder.Text = picked
+        GetType(QSO_FileMgmt).GetMethod("copy_upload", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, Nothing)
+        Assert.True(File.Exists(Path.Combine(Folder, "c.JPG")))
+    End Sub
+End Class
