@@ -1,7 +1,7 @@
 Imports System.Reflection
 ''' <summary>
 ''' Gives each test its own working folder, and closes the message boxes and dialogs that a job
-''' opens from a WinForms timer, keeping what each one showed.
+''' opens from a WinForms timer, keeping what each one showed. A message box is answered Yes (or OK).
 ''' </summary>
 Public MustInherit Class Ui
     Implements IDisposable
@@ -9,8 +9,6 @@ Public MustInherit Class Ui
     Protected ReadOnly Folder As String = Path.Combine(Path.GetTempPath(), "qsolog-" & Guid.NewGuid().ToString("N"))
     ''' <summary>The texts of the message boxes closed so far, in order.</summary>
     Protected ReadOnly Shown As New List(Of String)
-    ''' <summary>The answer a message box gets; OK and Yes close it on its first button.</summary>
-    Protected Answer As DialogResult = DialogResult.Yes
     ''' <summary>Called with each other dialog before it is closed.</summary>
     Protected OnDialog As Action(Of Form)
     Private ReadOnly seen As New HashSet(Of Form)
@@ -33,7 +31,7 @@ Public MustInherit Class Ui
             Dim text = f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
             If text IsNot Nothing Then
                 Shown.Add(CStr(text.GetValue(f)))
-                f.DialogResult = Answer
+                f.DialogResult = DialogResult.Yes
             Else
                 OnDialog?.Invoke(f)
                 f.Close()
@@ -45,11 +43,11 @@ Public MustInherit Class Ui
     ''' Enters the log of a call from Login, as a user does: it sets the active call and creates its
     ''' table. The log window it opens is closed.
     ''' </summary>
-    Protected Sub LogIn(callsign As String, Optional grid As String = "OI33jq")
+    Protected Sub LogIn(callsign As String)
         Using f As New Login
             f.Show()
             f.TxtCallSign.Text = callsign
-            f.TxtGrid.Text = grid
+            f.TxtGrid.Text = "OI33jq"
             f.RtbKegiatan.Text = "Contest"
             f.BtnOK.PerformClick()
         End Using
@@ -66,5 +64,7 @@ Public MustInherit Class Ui
             f.Dispose()
         Next
         timer.Dispose()
+        Environment.CurrentDirectory = Path.GetTempPath()
+        IO.Directory.Delete(Folder, True)
     End Sub
 End Class
