@@ -14,19 +14,13 @@ Public Class FileMgmtTests
         Next
     End Sub
 
-    Private Function Open() As QSO_FileMgmt
-        Dim f As New QSO_FileMgmt
-        f.Show()
-        Return f
-    End Function
-
     Private Shared Function Names(grid As DataGridView) As String()
         Return grid.Rows.Cast(Of DataGridViewRow).Select(Function(r) CStr(r.Cells(0).Value)).OrderBy(Function(n) n).ToArray()
     End Function
 
     <Fact>
     Public Sub GridsListNamesRelativeToTheirFolders()
-        Dim f = Open()
+        Dim f = Open(Of QSO_FileMgmt)()
         Assert.Equal({Nested, "b.ADI"}, Names(f.DGV_ADIF))
         Assert.Equal({"c.JPG"}, Names(f.DGV_EQSL))
         Assert.Equal({"h_card.JPG"}, Names(f.Dgv_QSL))
@@ -34,7 +28,7 @@ Public Class FileMgmtTests
 
     <Fact>
     Public Sub DeleteSelectedRemovesOnlyTheTickedFiles()
-        Dim f = Open()
+        Dim f = Open(Of QSO_FileMgmt)()
         Dim ticked = f.DGV_ADIF.Rows.Cast(Of DataGridViewRow).Single(Function(r) CStr(r.Cells(0).Value) = "b.ADI")
         ticked.Cells(1).Value = True
         f.BtnDeleteFile.PerformClick()
@@ -45,7 +39,7 @@ Public Class FileMgmtTests
 
     <Fact>
     Public Sub CopySelectedKeepsTheRelativePathUnderTheTargetFolder()
-        Dim f = Open()
+        Dim f = Open(Of QSO_FileMgmt)()
         f.DGV_ADIF.Rows.Cast(Of DataGridViewRow).Single(Function(r) CStr(r.Cells(0).Value) = Nested).Cells(1).Value = True
         f.TxtSelectedDrive.Text = Folder & Path.DirectorySeparatorChar
         f.TxtTargetFolder.Text = "backup"
@@ -56,7 +50,7 @@ Public Class FileMgmtTests
 
     <Fact>
     Public Sub UploadCopiesThePickedPictureIntoTheProgramFolder()
-        Dim f = Open()
+        Dim f = Open(Of QSO_FileMgmt)()
         Dim picked = Path.Combine(Folder, "YB1ABC_eQSL", "c.JPG")
         f.OFD.FileName = picked
         f.TxtSourceFolder.Text = picked

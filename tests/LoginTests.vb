@@ -3,26 +3,20 @@ Imports System.Data.SQLite
 Public Class LoginTests
     Inherits Ui
 
-    Private Function StartLogin() As Login
-        Dim f As New Login
-        f.Show()
-        Return f
-    End Function
-
     <Fact>
     Public Sub StartFillsTheFieldsFromTheFilesAndShowsTheTrial()
         File.WriteAllText("my_call.txt", "YB1ABC")
         File.WriteAllText("my_grid.txt", "OI33jq")
         File.WriteAllText("kegiatan.txt", "Contest")
         File.WriteAllText("home_call.txt", "YB0XYZ")
-        Dim f = StartLogin()
+        Dim f = Open(Of Login)()
         Assert.Equal({"YB1ABC", "OI33jq", "Contest", "YB0XYZ"}, {f.TxtCallSign.Text, f.TxtGrid.Text, f.RtbKegiatan.Text, f.TxtHomeCall.Text})
         Assert.StartsWith("Masa Free Premium tersisa :", Assert.Single(Shown))
     End Sub
 
     <Fact>
     Public Sub EnterSavesTheFilesCreatesTheLogAndListsIt()
-        Dim f = StartLogin()
+        Dim f = Open(Of Login)()
         f.TxtCallSign.Text = "YB1ABC"
         f.TxtGrid.Text = "OI33jq"
         f.RtbKegiatan.Text = "Contest"
@@ -52,7 +46,7 @@ Public Class LoginTests
 
     <Fact>
     Public Sub AboutUsShowsTheTitleAndVersionAndCloses()
-        Dim f = StartLogin()
+        Dim f = Open(Of Login)()
         Dim labels As String() = Nothing
         OnDialog = Sub(d)
                        Dim about = CType(d, QSO_AboutUs)

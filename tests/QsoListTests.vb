@@ -13,8 +13,7 @@ Public Class QsoListTests
         End Using
         Dim opened As New List(Of Form)
         OnDialog = AddressOf opened.Add
-        Dim f As New QSO_List
-        f.Show()
+        Dim f = Open(Of QSO_List)()
         f.BtnEdit.PerformClick()
         Assert.Empty(opened)
 

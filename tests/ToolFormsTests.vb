@@ -5,12 +5,6 @@ Public Class ToolFormsTests
         LogIn("YB1ABC")
     End Sub
 
-    Private Shared Function Open(Of T As {Form, New})() As T
-        Dim f As New T
-        f.Show()
-        Return f
-    End Function
-
     <Fact>
     Public Sub Adif2CabShowsTheDefaultsThenCreatesTheCabrilloHeaderAndKeepsTheEntries()
         Dim f = Open(Of ADIF2CAB)()

@@ -54,6 +54,13 @@ Public MustInherit Class Ui
         Shown.Clear()
     End Sub
 
+    ''' <summary>Opens a form as a new instance, as the program does.</summary>
+    Protected Shared Function Open(Of T As {Form, New})() As T
+        Dim f As New T
+        f.Show()
+        Return f
+    End Function
+
     ''' <summary>Raises a control's event as the user's action would, through its OnXxx method.</summary>
     Protected Shared Sub Raise(c As Control, onEvent As String, e As EventArgs)
         c.GetType().GetMethod(onEvent, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {e})
