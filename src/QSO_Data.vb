@@ -237,6 +237,7 @@ Friend Class QSO_Data
             Catch ex As SQLiteException
                 ' Every SQLiteException raised by Update is reported with this duplicate message.
                 MsgBox("Duplikat Data : " & Format(DTP_Tanggal.Value, "dd-MM-yyyy HH:mm:ss"))
+                dsQSO.RejectChanges()
             End Try
         Catch ex As SQLiteException
             MsgBox(ex.ToString)

@@ -86,6 +86,12 @@ Public Class QsoDataTests
         f.btnSave.PerformClick()
         Assert.Equal("Duplikat Data : 15-12-2026 10:30:45", Shown.Last())
         Assert.Single(Rows("SELECT * FROM qso_YB1ABC"))
+
+        ' The refused row is dropped, so the next contact in the same form saves on its own.
+        FillContact(f, "VK2ABC")
+        f.btnSave.PerformClick()
+        Assert.Equal("VK2ABC successfully saved (NEW DATA)", f.LblPesan.Text)
+        Assert.Equal({"VK2ABC", "YC2XYZ"}, Rows("SELECT callsign FROM qso_YB1ABC ORDER BY callsign"))
     End Sub
 
     <Fact>
