@@ -120,7 +120,7 @@ Public Class QSO_FileMgmt
                 If Not DGV_ADIF.Rows(e.RowIndex).Cells(1).ReadOnly Then
                     If DGV_ADIF.Rows(e.RowIndex).Cells(1).ReadOnly = False Then
                         Dim Path As String = ScanFolder & "_ADIF\" & DGV_ADIF.Rows(e.RowIndex).Cells(0).Value
-                        Process.Start(Path)
+                        If Environment.OSVersion.Platform = PlatformID.Win32NT Then Process.Start(Path) Else Process.Start("xdg-open", """" & Path.Replace("\", IO.Path.DirectorySeparatorChar) & """")
                     End If
                 End If
             End If
@@ -133,7 +133,7 @@ Public Class QSO_FileMgmt
                 If Not DGV_EQSL.Rows(e.RowIndex).Cells(1).ReadOnly Then
                     If DGV_EQSL.Rows(e.RowIndex).Cells(1).ReadOnly = False Then
                         Dim Path As String = ScanFolder & "_" & folder_qsl & "\" & DGV_EQSL.Rows(e.RowIndex).Cells(0).Value
-                        Process.Start(Path)
+                        If Environment.OSVersion.Platform = PlatformID.Win32NT Then Process.Start(Path) Else Process.Start("xdg-open", """" & Path.Replace("\", IO.Path.DirectorySeparatorChar) & """")
                     End If
                 End If
             End If
@@ -146,7 +146,7 @@ Public Class QSO_FileMgmt
                 If Not Dgv_QSL.Rows(e.RowIndex).Cells(1).ReadOnly Then
                     If Dgv_QSL.Rows(e.RowIndex).Cells(1).ReadOnly = False Then
                         Dim Path As String = directory & "\" & Dgv_QSL.Rows(e.RowIndex).Cells(0).Value
-                        Process.Start(Path)
+                        If Environment.OSVersion.Platform = PlatformID.Win32NT Then Process.Start(Path) Else Process.Start("xdg-open", """" & Path.Replace("\", IO.Path.DirectorySeparatorChar) & """")
                     End If
                 End If
             End If

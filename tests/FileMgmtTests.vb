@@ -27,6 +27,32 @@ Public Class FileMgmtTests
     End Sub
 
     <Fact>
+    Public Sub AClickOnANameHandsTheFullPathToTheDesktopOpener()
+        Dim opened = Path.Combine(Folder, "opened.txt")
+        File.WriteAllText(Path.Combine(Folder, "xdg-open"), "#!/bin/sh" & vbLf & "echo ""$1"" >> """ & opened & """" & vbLf)
+        Process.Start("chmod", "+x " & Path.Combine(Folder, "xdg-open")).WaitForExit()
+        Dim oldPath = Environment.GetEnvironmentVariable("PATH")
+        Environment.SetEnvironmentVariable("PATH", Folder & Path.PathSeparator & oldPath)
+        Try
+            Dim f = Open(Of QSO_FileMgmt)()
+            Dim expected As New List(Of String)
+            For Each click In {(f.DGV_ADIF, Nested, Path.Combine(Folder, "YB1ABC_ADIF", Nested)), (f.DGV_EQSL, "c.JPG", Path.Combine(Folder, "YB1ABC_eQSL", "c.JPG")), (f.Dgv_QSL, "h_card.JPG", Path.Combine(Folder, "h_card.JPG"))}
+                Dim row = click.Item1.Rows.Cast(Of DataGridViewRow).Single(Function(r) CStr(r.Cells(0).Value) = click.Item2).Index
+                Raise(click.Item1, "OnCellClick", New DataGridViewCellEventArgs(0, row))
+                expected.Add(click.Item3)
+                Dim deadline = Now.AddSeconds(10)
+                While (Not File.Exists(opened) OrElse File.ReadAllLines(opened).Length < expected.Count) AndAlso Now < deadline
+                    Threading.Thread.Sleep(100)
+                End While
+            Next
+            Assert.Equal(expected, File.ReadAllLines(opened))
+            Assert.True(f.Visible)
+        Finally
+            Environment.SetEnvironmentVariable("PATH", oldPath)
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub DeleteSelectedRemovesOnlyTheTickedFiles()
         Dim f = Open(Of QSO_FileMgmt)()
         Dim ticked = f.DGV_ADIF.Rows.Cast(Of DataGridViewRow).Single(Function(r) CStr(r.Cells(0).Value) = "b.ADI")
