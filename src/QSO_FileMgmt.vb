@@ -110,6 +110,11 @@ Public Class QSO_FileMgmt
 
     End Sub
 
+    ''' <summary>Opens a file with the desktop's program for it; off Windows through xdg-open.</summary>
+    Private Sub OpenFile(Path As String)
+        If Environment.OSVersion.Platform = PlatformID.Win32NT Then Process.Start(Path) Else Process.Start("xdg-open", """" & Path.Replace("\", IO.Path.DirectorySeparatorChar) & """")
+    End Sub
+
     Private Sub DGV_ADIF_CellClick(sender As Object, e As DataGridViewCellEventArgs) Handles DGV_ADIF.CellClick
         If e.RowIndex > -1 Then
             ' Only the filename column opens the file. Clicks on the checkbox column just toggle
@@ -120,7 +125,7 @@ Public Class QSO_FileMgmt
                 If Not DGV_ADIF.Rows(e.RowIndex).Cells(1).ReadOnly Then
                     If DGV_ADIF.Rows(e.RowIndex).Cells(1).ReadOnly = False Then
                         Dim Path As String = ScanFolder & "_ADIF\" & DGV_ADIF.Rows(e.RowIndex).Cells(0).Value
-                        If Environment.OSVersion.Platform = PlatformID.Win32NT Then Process.Start(Path) Else Process.Start("xdg-open", """" & Path.Replace("\", IO.Path.DirectorySeparatorChar) & """")
+                        OpenFile(Path)
                     End If
                 End If
             End If
@@ -133,7 +138,7 @@ Public Class QSO_FileMgmt
                 If Not DGV_EQSL.Rows(e.RowIndex).Cells(1).ReadOnly Then
                     If DGV_EQSL.Rows(e.RowIndex).Cells(1).ReadOnly = False Then
                         Dim Path As String = ScanFolder & "_" & folder_qsl & "\" & DGV_EQSL.Rows(e.RowIndex).Cells(0).Value
-                        If Environment.OSVersion.Platform = PlatformID.Win32NT Then Process.Start(Path) Else Process.Start("xdg-open", """" & Path.Replace("\", IO.Path.DirectorySeparatorChar) & """")
+                        OpenFile(Path)
                     End If
                 End If
             End If
@@ -146,7 +151,7 @@ Public Class QSO_FileMgmt
                 If Not Dgv_QSL.Rows(e.RowIndex).Cells(1).ReadOnly Then
                     If Dgv_QSL.Rows(e.RowIndex).Cells(1).ReadOnly = False Then
                         Dim Path As String = directory & "\" & Dgv_QSL.Rows(e.RowIndex).Cells(0).Value
-                        If Environment.OSVersion.Platform = PlatformID.Win32NT Then Process.Start(Path) Else Process.Start("xdg-open", """" & Path.Replace("\", IO.Path.DirectorySeparatorChar) & """")
+                        OpenFile(Path)
                     End If
                 End If
             End If
