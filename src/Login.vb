@@ -40,9 +40,8 @@ Public Class Login
             End If
         End If
         startdate = Now.ToUniversalTime()
-        ' Keeps the first 10 characters of the culture-formatted UTC time and appends midnight, so
-        ' the date part must be 10 characters long.
-        startdate = Microsoft.VisualBasic.Left(startdate.ToString, 10) + " 00:00:00"
+        ' Keeps the date of the UTC time, at midnight.
+        startdate = startdate.Date
 
         If Not (File.Exists("my_call.txt")) Then
             Dim createFile As New StreamWriter("my_call.txt")
@@ -174,6 +173,7 @@ Public Class Login
             End With
         Catch ex As Exception
         End Try
+        conn.Close()
 
         'SKEMA
 
@@ -245,7 +245,8 @@ Public Class Login
         strmIN = response.GetResponseStream()
         strmReader = New StreamReader(strmIN)
 
-        onlineVersion = strmReader.ReadToEnd
+        onlineVersion = strmReader.ReadToEnd.Trim
+        response.Close()
 
 
         ' Text comparison; it orders correctly only while both values are digit stamps of equal

@@ -9,9 +9,17 @@ Public Class LoginTests
         File.WriteAllText("my_grid.txt", "OI33jq")
         File.WriteAllText("kegiatan.txt", "Contest")
         File.WriteAllText("home_call.txt", "YB0XYZ")
-        Dim f = Open(Of Login)()
-        Assert.Equal({"YB1ABC", "OI33jq", "Contest", "YB0XYZ"}, {f.TxtCallSign.Text, f.TxtGrid.Text, f.RtbKegiatan.Text, f.TxtHomeCall.Text})
-        Assert.StartsWith("Masa Free Premium tersisa :", Assert.Single(Shown))
+        ' A culture whose date text is short ("15-12-26") still starts with today's date.
+        Dim culture = Threading.Thread.CurrentThread.CurrentCulture
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("fr-BE")
+        Try
+            Dim f = Open(Of Login)()
+            Assert.Equal({"YB1ABC", "OI33jq", "Contest", "YB0XYZ"}, {f.TxtCallSign.Text, f.TxtGrid.Text, f.RtbKegiatan.Text, f.TxtHomeCall.Text})
+            Assert.StartsWith("Masa Free Premium tersisa :", Assert.Single(Shown))
+            Assert.Equal(Now.ToUniversalTime.Date, startdate)
+        Finally
+            Threading.Thread.CurrentThread.CurrentCulture = culture
+        End Try
     End Sub
 
     <Fact>
