@@ -22,7 +22,7 @@ Public Class ADIF2CAB
         tr0 += "CATEGORY-ASSISTED: " & CboCategoryAssisted.Text & vbCrLf
         tr0 += "LOCATION: " & CboLocation.Text & vbCrLf
         tr0 += "CLAIMED-SCORE: " & 0 & vbCrLf
-        tr0 += "LOCATION: " & CboLocation.Text & vbCrLf
+        tr0 += "SOAPBOX: " & TxtSoapBox.Text & vbCrLf
         tr0 += "CLUB: " & TxtClub.Text & vbCrLf
         tr0 += "NAME: " & TxtName.Text & vbCrLf
         tr0 += "ADDRESS: " & TxtAddress1.Text & vbCrLf

@@ -18,12 +18,15 @@ Public Class ToolFormsTests
         f.TxtAddress3.Text = "Jakarta"
         f.TxtOperators.Text = "YB1ABC"
         f.TxtEmail.Text = "budi@example.com"
+        f.TxtSoapBox.Text = "73 de YB1ABC"
         f.BtnCreate.PerformClick()
 
         Dim log = File.ReadAllLines(Assert.Single(IO.Directory.GetFiles(Path.Combine(Folder, "YB1ABC_CAB"), "YB1ABC-cab-*.log")))
         Assert.Equal("START-OF-LOG: 3.0", log(0))
         Assert.Equal({"CONTEST: CQ-WW-SSB", "CALLSIGN: YB1ABC", "CATEGORY-OPERATOR: SINGLE-OP"}, log.Skip(1).Take(3))
         Assert.Contains("CATEGORY-MODE: PH", log)
+        Assert.Contains("SOAPBOX: 73 de YB1ABC", log)
+        Assert.Single(log, Function(l) l.StartsWith("LOCATION:"))
         Assert.Equal({"CLUB: MELMEFEN", "NAME: Budi", "ADDRESS: Jl. Merdeka 1", "ADDRESS: Jakarta", "OPERATORS: YB1ABC", "EMAIL: budi@example.com"},
                      log.SkipWhile(Function(l) Not l.StartsWith("CLUB:")).Take(6))
         Dim again = Open(Of ADIF2CAB)()
