@@ -31,20 +31,19 @@ Friend Class QSO_Data
 
     Private Sub QSOAdd_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         load_key()
-        ' If either lookup file cannot be read, the rest of Load is skipped. The connection is
-        ' then never opened and the QSO table is never filled.
+        ' A lookup file that cannot be read leaves its list empty, so no country is found.
         Try
             country_lines = IO.File.ReadAllLines("IARU-COUNTRY.txt")
         Catch ex As Exception
 
-            Exit Sub
+            country_lines = {}
         End Try
 
         Try
             continent_lines = IO.File.ReadAllLines("continent.txt")
         Catch ex As Exception
 
-            Exit Sub
+            continent_lines = {}
         End Try
         DtpValid.Visible = False
         LblInternet.Visible = False
@@ -182,14 +181,7 @@ Friend Class QSO_Data
                     ' saves within the same second share a file.
                     filename_lotw = my_call_act & "-" & TxtCallsign.Text.Replace("/", "_") & "-" & Format(Now(), "yyyyMMdd_HHmmss") & ".adi"
                     .Rows.Add(dr)
-                    ' Uploads are started here, before daQSO.Update. A record that Update later
-                    ' rejects has therefore already been passed to every upload routine.
                     fill_adif_line()
-                    Upload_hrdlog(adif_line)
-                    Upload_clublog(adif_line)
-                    Upload_eQSL(adif_line)
-                    Upload_lotw(filename_lotw)
-                    Upload_QRZ(adif_line)
                 End With
 
 
@@ -215,15 +207,16 @@ Friend Class QSO_Data
                     .Rows(0)("home_call") = IIf(home_call = "", my_call_act, home_call)
                     filename_lotw = my_call_act & "-" & TxtCallsign.Text.Replace("/", "_") & "-" & Format(Now(), "yyyyMMdd_HHmmss") & ".adi"
                     fill_adif_line()
-                    Upload_hrdlog(adif_line)
-                    Upload_clublog(adif_line)
-                    Upload_eQSL(adif_line)
-                    Upload_lotw(filename_lotw)
-                    Upload_QRZ(adif_line)
                 End With
             End If
             Try
                 daQSO.Update(dsQSO, "QSO")
+                ' Uploaded only once the log has taken the record.
+                Upload_hrdlog(adif_line)
+                Upload_clublog(adif_line)
+                Upload_eQSL(adif_line)
+                Upload_lotw(filename_lotw)
+                Upload_QRZ(adif_line)
                 LblPesan.Text = TxtCallsign.Text & " successfully saved (" & IIf(State = FormState.adStateAddMode, "NEW DATA", "DATA EDITED") & ")"
                 If State = FormState.adStateAddMode Then
                     ' After an add, only the contact-specific fields are cleared. Frequency, mode
@@ -235,8 +228,12 @@ Friend Class QSO_Data
 
                 TxtCallsign.Select()
             Catch ex As SQLiteException
-                ' Every SQLiteException raised by Update is reported with this duplicate message.
-                MsgBox("Duplikat Data : " & Format(DTP_Tanggal.Value, "dd-MM-yyyy HH:mm:ss"))
+                ' A key violation is a duplicate; any other failure is reported as it is.
+                If ex.ResultCode = SQLiteErrorCode.Constraint Then
+                    MsgBox("Duplikat Data : " & Format(DTP_Tanggal.Value, "dd-MM-yyyy HH:mm:ss"))
+                Else
+                    MsgBox(ex.Message)
+                End If
                 dsQSO.RejectChanges()
             End Try
         Catch ex As SQLiteException
@@ -341,7 +338,7 @@ Friend Class QSO_Data
 
     ''' <summary>
     ''' The result is also left in adaData, which is what Search_Dupe reads. If the query throws,
-    ''' the function returns False but adaData keeps its previous value.
+    ''' both are False.
     ''' </summary>
     Private Function CariCallsign(ByVal sSQL As String, ByVal ParamArray parameters() As SQLiteParameter)
         Dim cmd As New SQLiteCommand(sSQL)
@@ -358,6 +355,8 @@ Friend Class QSO_Data
             cmd.Connection.Close()
             Return adaData
         Catch ex As Exception
+            cnBlogKU.Close()
+            adaData = False
             Return False
         End Try
     End Function
@@ -382,6 +381,7 @@ Friend Class QSO_Data
             stream = response.GetResponseStream()
             reader = New System.IO.StreamReader(stream)
             sHTML = reader.ReadToEnd
+            response.Close()
         Catch ex As Exception
             Exit Sub
         End Try
@@ -457,12 +457,18 @@ Friend Class QSO_Data
             Dim iPos As Long
             Dim iPos2 As Integer
 
-            request = System.Net.WebRequest.Create("https://xmldata.qrz.com/xml/current/?s=" & qrz_key & ";callsign=" & sCallsign)
-            response = request.GetResponse()
-            stream = response.GetResponseStream()
+            Dim sHTML As String = ""
+            Try
+                request = System.Net.WebRequest.Create("https://xmldata.qrz.com/xml/current/?s=" & qrz_key & ";callsign=" & sCallsign)
+                response = request.GetResponse()
+                stream = response.GetResponseStream()
 
-            reader = New System.IO.StreamReader(stream)
-            Dim sHTML As String = reader.ReadToEnd
+                reader = New System.IO.StreamReader(stream)
+                sHTML = reader.ReadToEnd
+                response.Close()
+            Catch ex As Exception
+                Exit Sub
+            End Try
             iPos2 = sHTML.Length
 
             cariString1 = "<name_fmt>"
@@ -534,7 +540,7 @@ Friend Class QSO_Data
 
             reader = New System.IO.StreamReader(stream)
             Dim sHTML As String = reader.ReadToEnd
-
+            response.Close()
 
             ' The response counts as a hit only if it contains the callsign in upper case.
             cariString1 = sCallsign.ToUpper
@@ -592,7 +598,7 @@ Friend Class QSO_Data
                 If Not (Format(DtpValid.Value, "yyyyMMdd") < Format(DTP_Tanggal.Value, "yyyyMMdd")) Then
                     sResp = a2
                 Else
-                    IIf(a2 > 0, a2, sResp)
+                    sResp = IIf(a2 > 0, a2, sResp)
                 End If
                 TxtDXP_ID.Text = sResp
             Else
@@ -604,6 +610,8 @@ Friend Class QSO_Data
                 Exit Sub
             End If
         Catch ex As Exception
+            TxtDXP_ID.Text = ""
+            DtpValid.Visible = False
         End Try
     End Sub
     Private Function UnixToDateTime(ByVal unixTimeStamp As Double) As DateTime
@@ -679,18 +687,18 @@ Friend Class QSO_Data
         ' A four-character locator gets "ll" appended so the subsquare terms can be read. The
         ' padding is written back into the text box, so it is also what gets saved and uploaded.
         If Mid(TxtGridSquare.Text, 5, 2) = "" Then TxtGridSquare.Text &= "ll"
-        ' Maidenhead locator to degrees. Uppercase field letters count from 'A' = 0 and lowercase
-        ' subsquare letters from 'a' = 0. Latitude is 10° per field letter, 1° per digit and 1/24°
+        ' Maidenhead locator to degrees. Field letters count from 'A' = 0 and subsquare letters
+        ' from 'a' = 0, in either case. Latitude is 10° per field letter, 1° per digit and 1/24°
         ' per subsquare, plus 1/48° to reach the subsquare centre, minus 90. For "OI33ll": 8*10 +
         ' 3 + 11/24 + 1/48 - 90 ≈ -6.52.
-        PosLat1 = ((Asc(Mid(TxtGridSquare.Text, 2, 1)) - 65) * 10) + Val(Mid(TxtGridSquare.Text, 4, 1)) + ((Asc(Mid(TxtGridSquare.Text, 6, 1)) - 97) / 24) + (1 / 48) - 90
+        PosLat1 = ((Asc(UCase(Mid(TxtGridSquare.Text, 2, 1))) - 65) * 10) + Val(Mid(TxtGridSquare.Text, 4, 1)) + ((Asc(LCase(Mid(TxtGridSquare.Text, 6, 1))) - 97) / 24) + (1 / 48) - 90
         ' Longitude uses twice the latitude steps: 20° per field letter, 2° per digit and 1/12°
         ' per subsquare, plus 1/24°, minus 180. For "OI33ll": 14*20 + 3*2 + 11/12 + 1/24 - 180 ≈
         ' 106.96.
-        PosLon1 = ((Asc(Mid(TxtGridSquare.Text, 1, 1)) - 65) * 20) + (Val(Mid(TxtGridSquare.Text, 3, 1)) * 2) + ((Asc(Mid(TxtGridSquare.Text, 5, 1)) - 97) / 12) + (1 / 24) - 180
+        PosLon1 = ((Asc(UCase(Mid(TxtGridSquare.Text, 1, 1))) - 65) * 20) + (Val(Mid(TxtGridSquare.Text, 3, 1)) * 2) + ((Asc(LCase(Mid(TxtGridSquare.Text, 5, 1))) - 97) / 12) + (1 / 24) - 180
         If Mid(TxtMyGrid.Text, 5, 2) = "" Then TxtMyGrid.Text &= "ll"
-        PosLat2 = ((Asc(Mid(TxtMyGrid.Text, 2, 1)) - 65) * 10) + Val(Mid(TxtMyGrid.Text, 4, 1)) + ((Asc(Mid(TxtMyGrid.Text, 6, 1)) - 97) / 24) + (1 / 48) - 90
-        PosLon2 = ((Asc(Mid(TxtMyGrid.Text, 1, 1)) - 65) * 20) + (Val(Mid(TxtMyGrid.Text, 3, 1)) * 2) + ((Asc(Mid(TxtMyGrid.Text, 5, 1)) - 97) / 12) + (1 / 24) - 180
+        PosLat2 = ((Asc(UCase(Mid(TxtMyGrid.Text, 2, 1))) - 65) * 10) + Val(Mid(TxtMyGrid.Text, 4, 1)) + ((Asc(LCase(Mid(TxtMyGrid.Text, 6, 1))) - 97) / 24) + (1 / 48) - 90
+        PosLon2 = ((Asc(UCase(Mid(TxtMyGrid.Text, 1, 1))) - 65) * 20) + (Val(Mid(TxtMyGrid.Text, 3, 1)) * 2) + ((Asc(LCase(Mid(TxtMyGrid.Text, 5, 1))) - 97) / 12) + (1 / 24) - 180
         ' The distance is shown in whole kilometres, truncated rather than rounded.
         TxtDistance.Text = Int(distance(PosLat1, PosLon1, PosLat2, PosLon2, "K"))
     End Sub
@@ -774,8 +782,7 @@ Friend Class QSO_Data
         Dim prefix As String
         Dim line As String
         Dim prefix_ctr As String
-        ' The callsign must have at least two characters.
-        Dim prefix_split As Integer = Val(TxtCallsign.Text.Substring(1, 1))
+        Dim prefix_split As Integer = Val(Mid(TxtCallsign.Text, 2, 1))
         For Each line_string As String In country_lines
             line = line_string
             ' The first 7 characters hold a prefix or an "A–B" range written with an en dash, not
@@ -920,6 +927,7 @@ Friend Class QSO_Data
         Dim response As System.Net.HttpWebResponse
         Try
             response = request.GetResponse()
+            response.Close()
             LblInternet.Text = ""
         Catch ex As Exception
             LblInternet.Text = "Internet tidak tersedia"

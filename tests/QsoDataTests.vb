@@ -100,6 +100,40 @@ Public Class QsoDataTests
         f.TxtCallsign.Text = "KH6ABC"
         Raise(f.TxtCallsign, "OnLostFocus", EventArgs.Empty)
         Assert.Equal({"Hawaii", "110", "KH6", "OC", "31", "61"}, {f.TxtCountry.Text, f.TxtDXCC.Text, f.TxtPrefix.Text, f.TxtContinent.Text, f.TxtCQZ.Text, f.TxtITUZ.Text})
+        f.TxtCallsign.Text = "W"
+        Raise(f.TxtCallsign, "OnLostFocus", EventArgs.Empty)
+        Assert.Equal("United States", f.TxtCountry.Text)
+    End Sub
+
+    <Fact>
+    Public Sub AMissingCountryFileFindsNoCountryAndTheContactStillSaves()
+        File.Delete("IARU-COUNTRY.txt")
+        Dim f = OpenData(FormState.adStateAddMode)
+        FillContact(f, "YC2XYZ")
+        Raise(f.TxtCallsign, "OnLostFocus", EventArgs.Empty)
+        Assert.Equal("", f.TxtCountry.Text)
+        f.btnSave.PerformClick()
+        Assert.Equal({"YC2XYZ"}, Rows("SELECT callsign FROM qso_YB1ABC"))
+    End Sub
+
+    <Fact>
+    Public Sub OnlineLookupsThatCannotReachTheirServicesLeaveTheFormWorking()
+        Dim proxy = Net.WebRequest.DefaultWebProxy
+        ' Nothing listens on this port, so every service is unreachable.
+        Net.WebRequest.DefaultWebProxy = New Net.WebProxy("http://127.0.0.1:1")
+        Try
+            Dim f = OpenData(FormState.adStateAddMode)
+            f.ChkInternet.Checked = True
+            Assert.StartsWith("Koneksi Online", Assert.Single(Shown))
+            ' A QRZ session opened earlier.
+            qrz_open = True
+            f.TxtCallsign.Text = "YC2XYZ"
+            Raise(f.TxtCallsign, "OnLostFocus", EventArgs.Empty)
+            Assert.Equal("Indonesia", f.TxtCountry.Text)
+        Finally
+            Net.WebRequest.DefaultWebProxy = proxy
+            qrz_open = False
+        End Try
     End Sub
 
     <Fact>
@@ -108,6 +142,9 @@ Public Class QsoDataTests
         f.TxtGridSquare.Text = "PM95"
         Raise(f.TxtGridSquare, "OnLostFocus", EventArgs.Empty)
         Assert.Equal({"PM95ll", "OI33jq", "5735"}, {f.TxtGridSquare.Text, f.TxtMyGrid.Text, f.TxtDistance.Text})
+        f.TxtGridSquare.Text = "pm95LL"
+        Raise(f.TxtGridSquare, "OnLostFocus", EventArgs.Empty)
+        Assert.Equal("5735", f.TxtDistance.Text)
     End Sub
 
     <Fact>
