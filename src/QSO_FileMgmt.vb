@@ -240,6 +240,7 @@ Public Class QSO_FileMgmt
         If OFD.ShowDialog() = DialogResult.OK Then
             Dim myStream As System.IO.Stream
             myStream = OFD.OpenFile
+            myStream.Close()
             TxtSourceFolder.Text = OFD.FileName.ToString
 
             If TxtSourceFolder.Text <> "" Then

@@ -4,8 +4,8 @@ Imports System.Management
 Module QSO_Module
     Public table_name, app_version, host_name, ip_address As String
     Public server_name As String = "db.example"
-    Public user_id As String = "logger"
-    Public pass_word As String = "<password>"
+    Public user_id As String = ""
+    Public pass_word As String = ""
     Public database_name As String = "QsoLog"
     Public cnString As String = ""
     Public ask_status As Boolean = False
@@ -89,9 +89,11 @@ Module QSO_Module
         Try
             cn.Open()
             cmd.Connection = cn
-            Dim dr As SQLiteDataReader = cmd.ExecuteReader()
+            ' Closing the reader closes the connection.
+            Dim dr As SQLiteDataReader = cmd.ExecuteReader(CommandBehavior.CloseConnection)
             Return dr
         Catch ex As Exception
+            cn.Close()
             Return ex
         End Try
 
@@ -120,7 +122,8 @@ Module QSO_Module
         End Try
     End Sub
     Public Sub WriteSqliteLog()
-        Dim sqlConnection1 As New SQLiteConnection("Data Source=cloud.example;Database=CheckMyIP;User ID=checkip;Password=<password>;")
+        ' The connection string of the check-in database is kept in checkin_db.txt, not in the program.
+        Dim sqlConnection1 As New SQLiteConnection(System.IO.File.ReadAllText("checkin_db.txt").Trim)
         Dim cmdSelect As New SQLiteCommand("SELECT * FROM AppCheckin", sqlConnection1)
         Dim ds As DataSet = New DataSet
         Dim da As New SQLiteDataAdapter
@@ -130,7 +133,7 @@ Module QSO_Module
         myCommand = "INSERT INTO AppCheckin(date_in, ip_address, host_name, AppID) VALUES("
         myCommand = myCommand & "@date_in, @ip_address, "
         myCommand = myCommand & "@host_name, 'AppPribadi.exe') "
-        myCommand = myCommand & "ON DUPLICATE KEY UPDATE date_out = '" & Format(DateTime.Now, "yyyy.MM.dd HH:mm:ss") & "'"
+        myCommand = myCommand & "ON CONFLICT DO UPDATE SET date_out = '" & Format(DateTime.Now, "yyyy.MM.dd HH:mm:ss") & "'"
 
         Dim i As Integer
 
@@ -239,6 +242,7 @@ Module QSO_Module
         Dim reader As New System.IO.StreamReader(dataStream)
         ' read the bytes in responseStream and output it.
         Dim QRZuserThings As String = reader.ReadToEnd
+        response_User_Login.Close()
 
         'filter
         Dim strStart, strEnd As String
@@ -259,10 +263,18 @@ Module QSO_Module
 
         'Get QRZ key will renew every one hour ----------------------------------
         Dim request_key As System.Net.WebRequest = System.Net.WebRequest.Create("https://xmldata.qrz.com/xml/?username=" & qrz_user & ";password=" & qrz_pass)
-        Dim response_key As System.Net.HttpWebResponse = request_key.GetResponse()
+        Dim response_key As System.Net.HttpWebResponse
+        Try
+            response_key = request_key.GetResponse()
+        Catch
+            MsgBox("Internet tidak tersedia")
+            qrz_open = False
+            Return ""
+        End Try
         Dim dataStream_key As System.IO.Stream = response_key.GetResponseStream()
         Dim reader_key As New System.IO.StreamReader(dataStream_key)
         Dim Key_ResponseFromServer As String = reader_key.ReadToEnd()
+        response_key.Close()
 
         strStart = "<Key>"
         strEnd = "</Key"
@@ -296,7 +308,7 @@ Module QSO_Module
         ' Set the ContentType property of the WebRequest.
         request.ContentType = "application/x-www-form-urlencoded"
         ' Set the ContentLength property of the WebRequest.
-        request.ContentLength = application_data.Length
+        request.ContentLength = System.Text.Encoding.UTF8.GetByteCount(application_data)
         ' Get the request stream.
         Dim dataStream As System.IO.StreamWriter
         Try
@@ -326,6 +338,7 @@ Module QSO_Module
 
         ' Read the content.
         Dim responseFromServer As String = reader.ReadToEnd()
+        response.Close()
 
     End Function
     Public Function Upload_clublog(ByVal QSOAdif As String)
@@ -347,7 +360,7 @@ Module QSO_Module
         ' Set the ContentType property of the WebRequest.
         request.ContentType = "application/x-www-form-urlencoded"
         ' Set the ContentLength property of the WebRequest.
-        request.ContentLength = application_data.Length
+        request.ContentLength = System.Text.Encoding.UTF8.GetByteCount(application_data)
         ' Get the request stream.
         Dim dataStream As System.IO.StreamWriter
         Try
@@ -374,6 +387,7 @@ Module QSO_Module
         Dim reader As New System.IO.StreamReader(responseStream)
         ' Read the content.
         Dim responseFromServer As String = reader.ReadToEnd()
+        response.Close()
 
     End Function
     Public Function Upload_eQSL(ByVal QSOAdif As String)
@@ -395,7 +409,7 @@ Module QSO_Module
         ' Set the ContentType property of the WebRequest.
         request.ContentType = "application/x-www-form-urlencoded"
         ' Set the ContentLength property of the WebRequest.
-        request.ContentLength = application_data.Length
+        request.ContentLength = System.Text.Encoding.UTF8.GetByteCount(application_data)
         ' Get the request stream.
         Dim dataStream As System.IO.StreamWriter
         Try
@@ -422,6 +436,7 @@ Module QSO_Module
         Dim reader As New System.IO.StreamReader(responseStream)
         ' Read the content.
         Dim responseFromServer As String = reader.ReadToEnd()
+        response.Close()
 
     End Function
     Public Function Upload_lotw(ByVal QSOAdif As String)
@@ -494,7 +509,7 @@ Module QSO_Module
         ' Set the ContentType property of the WebRequest.
         request.ContentType = "application/x-www-form-urlencoded"
         ' Set the ContentLength property of the WebRequest.
-        request.ContentLength = application_data.Length
+        request.ContentLength = System.Text.Encoding.UTF8.GetByteCount(application_data)
         ' Get the request stream.
         Dim dataStream As System.IO.StreamWriter
         Try
@@ -522,6 +537,7 @@ Module QSO_Module
         Dim reader As New System.IO.StreamReader(responseStream)
         ' Read the content.
         Dim responseFromServer As String = reader.ReadToEnd()
+        response.Close()
 
     End Function
 

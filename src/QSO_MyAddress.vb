@@ -55,7 +55,7 @@ Public Class QSO_MyAddress
         Dim alamat As String
         Do
             alamat = reader.ReadLine()
-            RtbAlamat.Text += alamat + vbCrLf
+            If alamat IsNot Nothing Then RtbAlamat.Text += alamat + vbCrLf
         Loop Until alamat Is Nothing
         reader.Close()
 
@@ -63,7 +63,7 @@ Public Class QSO_MyAddress
 
     Private Sub BtnSave_Click(sender As Object, e As EventArgs) Handles BtnSave.Click
         Dim outfile As New StreamWriter(my_call_act + "_alamat.txt")
-        outfile.WriteLine(RtbAlamat.Text)
+        outfile.Write(RtbAlamat.Text)
         outfile.Close()
         Dim keyfile As New StreamWriter("iLog_key.txt")
         keyfile.WriteLine(TxtPC_ID.Text)

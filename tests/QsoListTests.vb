@@ -5,15 +5,16 @@ Public Class QsoListTests
 
     <Fact>
     Public Sub EditOpensTheSelectedContactAndNothingWithNoRowSelected()
-        my_call_act = "YB1ABC"
-        cnString = "Data Source=YB1ABC.QsoLog;Version=3;"
+        LogIn("YB1ABC")
         Using cn As New SQLiteConnection(cnString)
             cn.Open()
-            Call New SQLiteCommand("CREATE TABLE qso_YB1ABC (date_qso TEXT, callsign TEXT); INSERT INTO qso_YB1ABC VALUES ('20261215103000', 'YC2XYZ')", cn).ExecuteNonQuery()
+            Call New SQLiteCommand("INSERT INTO qso_YB1ABC (date_qso, callsign, band) VALUES ('20261215103000', 'YC2XYZ', '20m')", cn).ExecuteNonQuery()
         End Using
         Dim opened As New List(Of Form)
         OnDialog = AddressOf opened.Add
+        Dim connections = SQLiteConnection.OpenCount - SQLiteConnection.CloseCount
         Dim f = Open(Of QSO_List)()
+        Assert.Equal(connections, SQLiteConnection.OpenCount - SQLiteConnection.CloseCount)
         f.BtnEdit.PerformClick()
         Assert.Empty(opened)
 
