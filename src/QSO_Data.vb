@@ -29,7 +29,7 @@ Friend Class QSO_Data
     Dim continent_lines As String()
     Dim cnQSO As SQLiteConnection
 
-    Private Sub QSOAdd_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub QSO_Data_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         load_key()
         ' A lookup file that cannot be read leaves its list empty, so no country is found.
         Try
@@ -281,7 +281,7 @@ Friend Class QSO_Data
         objWriter.Close()
     End Sub
 
-    Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TimerUTC.Tick
+    Private Sub TimerUTC_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TimerUTC.Tick
         LblUTC.Text = Now.ToUniversalTime.ToString & " UTC Live"
         If ChkAutoDate.Checked Then DTP_Tanggal.Value = Now.ToUniversalTime
     End Sub

@@ -2,7 +2,7 @@ Imports System.IO
 Imports System.ComponentModel
 
 Public Class QSO_FileMgmt
-    Private Sub QSO_MaintADIF_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub QSO_FileMgmt_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' The first tick comes 2 s after load, so the drive grid is empty until then.
         Timer1.Interval = 2000
         Timer1.Start()
@@ -75,7 +75,7 @@ Public Class QSO_FileMgmt
     ''' indices stay valid. The read-only flag is what the click handlers use to tell that a row's
     ''' file is gone.
     ''' </summary>
-    Private Sub BtnDeleteADIF_Click(sender As Object, e As EventArgs) Handles BtnDeleteFile.Click
+    Private Sub BtnDeleteFile_Click(sender As Object, e As EventArgs) Handles BtnDeleteFile.Click
         For i = 0 To DGV_ADIF.Rows.Count - 1
             ' A ticked cell holds True, which equals "True" under loose comparison. A box never
             ' touched holds Nothing and does not match.
@@ -145,7 +145,7 @@ Public Class QSO_FileMgmt
         End If
     End Sub
 
-    Private Sub DGV_qSL_CellClick(sender As Object, e As DataGridViewCellEventArgs) Handles Dgv_QSL.CellClick
+    Private Sub Dgv_QSL_CellClick(sender As Object, e As DataGridViewCellEventArgs) Handles Dgv_QSL.CellClick
         If e.RowIndex > -1 Then
             If e.ColumnIndex < 1 Then
                 If Not Dgv_QSL.Rows(e.RowIndex).Cells(1).ReadOnly Then
@@ -158,7 +158,7 @@ Public Class QSO_FileMgmt
         End If
     End Sub
 
-    Private Sub BtnCopyADIF_Click(sender As Object, e As EventArgs) Handles BtnCopyFile.Click
+    Private Sub BtnCopyFile_Click(sender As Object, e As EventArgs) Handles BtnCopyFile.Click
 
 
         For i = 0 To DGV_ADIF.Rows.Count - 1

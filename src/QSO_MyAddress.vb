@@ -4,7 +4,7 @@ Public Class QSO_MyAddress
     Dim text_to_display As String
 
 
-    Private Sub QSO_My_Address_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub QSO_MyAddress_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         text_to_display = "1. Harga Premium Member adalah Rp. 50.000, ditransfer ke" + vbCrLf
         text_to_display += "    Bank Mandiri 000 00 0000000 0 a/n Admin" & vbCrLf
         text_to_display += "2. Pengguna harus mengisi email dan klik Upgrade" & vbCrLf

@@ -4,7 +4,7 @@ Public Class QSO_PetunjukPrint
     ''' Runs on Load and replaces the designer's placeholder " text" and empty box with the
     ''' Indonesian instructions.
     ''' </summary>
-    Private Sub eQL_PetunjukPrint_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub QSO_PetunjukPrint_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         LblInfo.Text = "Petunjuk mencetak eQSL Card"
         ' Only this line assigns with = and every later line appends, so it must stay first or
         ' text from an earlier load would remain.
