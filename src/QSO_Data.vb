@@ -113,21 +113,21 @@ Friend Class QSO_Data
                 DTP_Tanggal.Text = dtm_date
                 ' DBNull columns are shown as empty text. Every field is read from row 0, the row
                 ' matched by date_qso and callsign.
-                TxtCallsign.Text = If(IsDBNull(dt.Rows(0)("callsign")).ToString, "", dt.Rows(0)("callsign"))
-                TxtOperator.Text = IIf(IsDBNull(dt.Rows(0)("operator")).ToString, "", dt.Rows(0)("operator"))
-                TxtBand.Text = IIf(IsDBNull(dt.Rows(0)("band")).ToString, "", dt.Rows(0)("band"))
-                TxtFreq.Text = IIf(IsDBNull(dt.Rows(0)("frequency")).ToString, "", dt.Rows(0)("frequency"))
-                CboMode.Text = IIf(IsDBNull(dt.Rows(0)("mode")).ToString, "", dt.Rows(0)("mode"))
-                TxtRST.Text = IIf(IsDBNull(dt.Rows(0)("rst")).ToString, "", dt.Rows(0)("rst"))
-                RtbKegiatan.Text = IIf(IsDBNull(dt.Rows(0)("my_kegiatan")).ToString, "", dt.Rows(0)("my_kegiatan"))
-                LblMyCallsign.Text = IIf(IsDBNull(dt.Rows(0)("my_callsign")).ToString, "", dt.Rows(0)("my_callsign"))
-                TxtMyRST.Text = IIf(IsDBNull(dt.Rows(0)("my_rst")).ToString, "", dt.Rows(0)("my_rst"))
-                TxtMyGrid.Text = IIf(IsDBNull(dt.Rows(0)("my_grid")).ToString, "", dt.Rows(0)("my_grid"))
-                TxtGridSquare.Text = IIf(IsDBNull(dt.Rows(0)("GridSquare")).ToString, "", dt.Rows(0)("GridSquare"))
-                TxtDistance.Text = IIf(IsDBNull(dt.Rows(0)("distance")).ToString, "", dt.Rows(0)("distance"))
-                TxtSatName.Text = IIf(IsDBNull(dt.Rows(0)("sat_name")).ToString, "", dt.Rows(0)("sat_name"))
-                CboPropMode.Text = IIf(IsDBNull(dt.Rows(0)("prop_mode")).ToString, "", dt.Rows(0)("prop_mode"))
-                TxtDXP_ID.Text = IIf(IsDBNull(dt.Rows(0)("dxp_id")).ToString, "", dt.Rows(0)("dxp_id"))
+                TxtCallsign.Text = If(IsDBNull(dt.Rows(0)("callsign")), "", dt.Rows(0)("callsign"))
+                TxtOperator.Text = IIf(IsDBNull(dt.Rows(0)("operator")), "", dt.Rows(0)("operator"))
+                TxtBand.Text = IIf(IsDBNull(dt.Rows(0)("band")), "", dt.Rows(0)("band"))
+                TxtFreq.Text = IIf(IsDBNull(dt.Rows(0)("frequency")), "", dt.Rows(0)("frequency"))
+                CboMode.Text = IIf(IsDBNull(dt.Rows(0)("mode")), "", dt.Rows(0)("mode"))
+                TxtRST.Text = IIf(IsDBNull(dt.Rows(0)("rst")), "", dt.Rows(0)("rst"))
+                RtbKegiatan.Text = IIf(IsDBNull(dt.Rows(0)("my_kegiatan")), "", dt.Rows(0)("my_kegiatan"))
+                LblMyCallsign.Text = IIf(IsDBNull(dt.Rows(0)("my_callsign")), "", dt.Rows(0)("my_callsign"))
+                TxtMyRST.Text = IIf(IsDBNull(dt.Rows(0)("my_rst")), "", dt.Rows(0)("my_rst"))
+                TxtMyGrid.Text = IIf(IsDBNull(dt.Rows(0)("my_grid")), "", dt.Rows(0)("my_grid"))
+                TxtGridSquare.Text = IIf(IsDBNull(dt.Rows(0)("GridSquare")), "", dt.Rows(0)("GridSquare"))
+                TxtDistance.Text = IIf(IsDBNull(dt.Rows(0)("distance")), "", dt.Rows(0)("distance"))
+                TxtSatName.Text = IIf(IsDBNull(dt.Rows(0)("sat_name")), "", dt.Rows(0)("sat_name"))
+                CboPropMode.Text = IIf(IsDBNull(dt.Rows(0)("prop_mode")), "", dt.Rows(0)("prop_mode"))
+                TxtDXP_ID.Text = IIf(IsDBNull(dt.Rows(0)("dxp_id")), "", dt.Rows(0)("dxp_id"))
                 TxtCallsign.Select()
             Catch ex As SQLiteException
                 MsgBox(ex.ToString)
@@ -343,10 +343,10 @@ Friend Class QSO_Data
     Private Function CariCallsign(ByVal sSQL As String, ByVal ParamArray parameters() As SQLiteParameter)
         Dim cmd As New SQLiteCommand(sSQL)
         cmd.Parameters.AddRange(parameters)
-        Dim cnBlogKU As New SQLiteConnection(cnString)
+        Dim cn As New SQLiteConnection(cnString)
         Try
-            cnBlogKU.Open()
-            cmd.Connection = cnBlogKU
+            cn.Open()
+            cmd.Connection = cn
             Dim rdr As SQLiteDataReader
             rdr = cmd.ExecuteReader
             adaData = rdr.HasRows
@@ -355,7 +355,7 @@ Friend Class QSO_Data
             cmd.Connection.Close()
             Return adaData
         Catch ex As Exception
-            cnBlogKU.Close()
+            cn.Close()
             adaData = False
             Return False
         End Try
@@ -602,10 +602,8 @@ Friend Class QSO_Data
                 End If
                 TxtDXP_ID.Text = sResp
             Else
-                Dim sResp As String
-                sResp = "Not Registered"
                 DtpValid.Visible = False
-                TxtDXP_ID.Text = sResp
+                TxtDXP_ID.Text = "Not Registered"
                 LblPesan.Text = "Call Sign tidak ada di dxportable.com"
                 Exit Sub
             End If
@@ -638,15 +636,13 @@ Friend Class QSO_Data
         Catch ex As Exception
             Exit Sub
         End Try
-        Dim l As String
         Dim op As String = ""
         For Each line As String In lines
-            l = line
             ' Lines are callsign, tab, operator, as BtnNewCall_Click writes them. The first line
             ' containing the callsign followed by a tab is used.
-            Dim iPos1 As Integer = l.IndexOf(sCallSign & vbTab)
+            Dim iPos1 As Integer = line.IndexOf(sCallSign & vbTab)
             If iPos1 > -1 Then
-                op = l.Replace(sCallSign, "")
+                op = line.Replace(sCallSign, "")
                 op = op.Replace(vbTab, "")
                 TxtOperator.Text = op
 
@@ -665,7 +661,7 @@ Friend Class QSO_Data
     End Sub
 
     Private Sub BtnNewCall_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles BtnNewCall.Click
-        Dim filePath As String = String.Format("CallBookNew.txt")
+        Dim filePath As String = "CallBookNew.txt"
         If (IO.File.Exists(filePath) = True) Then
             ' This appends only when the file exists. Search_New creates it, so a lookup must have
             ' run first.
@@ -811,8 +807,7 @@ Friend Class QSO_Data
             ' The loop does not stop, so the last matching line sets the country.
             If prefix_ctr >= prefix_1 And prefix_ctr <= prefix_2 Then
 
-                Dim prefix_len As Integer = line.Length
-                CTY_Name = line.Substring(8, prefix_len - 8)
+                CTY_Name = line.Substring(8)
                 TxtCountry.Text = CTY_Name
             End If
         Next
@@ -823,36 +818,24 @@ Friend Class QSO_Data
             ' country, DXCC, prefix, continent, CQ zone and ITU zone. Each line therefore needs at
             ' least five tabs.
             If line_string.IndexOf(CTY_Name) > -1 Then
-                Dim sc_country As String
                 Dim iPos As Integer
-                Dim sc_dxcc As String
-                Dim sc_prefix As String
-                Dim sc_continent As String
-                Dim sc_CQZ As String
-                Dim sc_ITUZ As String
 
                 iPos = line.IndexOf(vbTab)
-                sc_country = line.Substring(0, iPos)
-                TxtCountry.Text = sc_country
+                TxtCountry.Text = line.Substring(0, iPos)
                 line = line.Substring(iPos + 1, Len(line) - iPos - 1)
                 iPos = line.IndexOf(vbTab)
-                sc_dxcc = line.Substring(0, iPos)
-                TxtDXCC.Text = sc_dxcc
+                TxtDXCC.Text = line.Substring(0, iPos)
                 line = line.Substring(iPos + 1, Len(line) - iPos - 1)
                 iPos = line.IndexOf(vbTab)
-                sc_prefix = line.Substring(0, iPos)
-                TxtPrefix.Text = sc_prefix
+                TxtPrefix.Text = line.Substring(0, iPos)
                 line = line.Substring(iPos + 1, Len(line) - iPos - 1)
                 iPos = line.IndexOf(vbTab)
-                sc_continent = line.Substring(0, iPos)
-                TxtContinent.Text = sc_continent
+                TxtContinent.Text = line.Substring(0, iPos)
                 line = line.Substring(iPos + 1, Len(line) - iPos - 1)
                 iPos = line.IndexOf(vbTab)
-                sc_CQZ = line.Substring(0, iPos)
-                TxtCQZ.Text = sc_CQZ
+                TxtCQZ.Text = line.Substring(0, iPos)
                 line = line.Substring(iPos + 1, Len(line) - iPos - 1)
-                sc_ITUZ = line
-                TxtITUZ.Text = sc_ITUZ
+                TxtITUZ.Text = line
                 Exit Sub
 
             End If
