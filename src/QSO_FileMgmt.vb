@@ -24,24 +24,20 @@ Public Class QSO_FileMgmt
 
         Try
             For Each file As String In My.Computer.FileSystem.GetFiles(ScanFolder & "_ADIF", FileIO.SearchOption.SearchAllSubDirectories, "*.ADI")
-                Dim file_ As String
-                file_ = file
                 ' Grid rows keep the path relative to the scanned root, subfolders included,
                 ' because the search is recursive. For example, with ScanFolder "C:\Log",
                 ' "C:\Log_ADIF\2020\a.ADI" becomes "2020\a.ADI". Delete, open and copy rebuild the
                 ' full path by putting the same root back in front. The root is written with the
                 ' platform's separator, the one the search returns.
-                Dim row_filename = file_.Replace((ScanFolder & "_ADIF\").Replace("\", IO.Path.DirectorySeparatorChar), "")
+                Dim row_filename = file.Replace((ScanFolder & "_ADIF\").Replace("\", IO.Path.DirectorySeparatorChar), "")
                 DGV_ADIF.Rows.Add(row_filename)
             Next
         Catch ex As Exception
         End Try
 
         Try
-            For Each file2 As String In My.Computer.FileSystem.GetFiles(ScanFolder & "_" & folder_qsl, FileIO.SearchOption.SearchAllSubDirectories, "*.JPG")
-                Dim file2_ As String
-                file2_ = file2
-                Dim row_filename = file2_.Replace((ScanFolder & "_" & folder_qsl & "\").Replace("\", IO.Path.DirectorySeparatorChar), "")
+            For Each file As String In My.Computer.FileSystem.GetFiles(ScanFolder & "_" & folder_qsl, FileIO.SearchOption.SearchAllSubDirectories, "*.JPG")
+                Dim row_filename = file.Replace((ScanFolder & "_" & folder_qsl & "\").Replace("\", IO.Path.DirectorySeparatorChar), "")
                 DGV_EQSL.Rows.Add(row_filename)
             Next
         Catch ex As Exception
@@ -50,17 +46,13 @@ Public Class QSO_FileMgmt
         Try
 
             For Each file As String In My.Computer.FileSystem.GetFiles(directory, FileIO.SearchOption.SearchAllSubDirectories, "h_*.JPG")
-                Dim file_ As String
-                file_ = file
-                Dim row_filename = file_.Replace((directory & "\").Replace("\", IO.Path.DirectorySeparatorChar), "")
+                Dim row_filename = file.Replace((directory & "\").Replace("\", IO.Path.DirectorySeparatorChar), "")
                 Dgv_QSL.Rows.Add(row_filename)
             Next
 
             ' This shares the Try with the JPG loop, so an error there also skips the JPEG files.
             For Each file As String In My.Computer.FileSystem.GetFiles(directory, FileIO.SearchOption.SearchAllSubDirectories, "h_*.JPEG")
-                Dim file_ As String
-                file_ = file
-                Dim row_filename = file_.Replace((directory & "\").Replace("\", IO.Path.DirectorySeparatorChar), "")
+                Dim row_filename = file.Replace((directory & "\").Replace("\", IO.Path.DirectorySeparatorChar), "")
                 Dgv_QSL.Rows.Add(row_filename)
             Next
 
@@ -123,10 +115,8 @@ Public Class QSO_FileMgmt
                 ' A read-only checkbox marks a row whose file was deleted, so there is nothing to
                 ' open.
                 If Not DGV_ADIF.Rows(e.RowIndex).Cells(1).ReadOnly Then
-                    If DGV_ADIF.Rows(e.RowIndex).Cells(1).ReadOnly = False Then
-                        Dim Path As String = ScanFolder & "_ADIF\" & DGV_ADIF.Rows(e.RowIndex).Cells(0).Value
-                        OpenFile(Path)
-                    End If
+                    Dim Path As String = ScanFolder & "_ADIF\" & DGV_ADIF.Rows(e.RowIndex).Cells(0).Value
+                    OpenFile(Path)
                 End If
             End If
         End If
@@ -136,10 +126,8 @@ Public Class QSO_FileMgmt
         If e.RowIndex > -1 Then
             If e.ColumnIndex < 1 Then
                 If Not DGV_EQSL.Rows(e.RowIndex).Cells(1).ReadOnly Then
-                    If DGV_EQSL.Rows(e.RowIndex).Cells(1).ReadOnly = False Then
-                        Dim Path As String = ScanFolder & "_" & folder_qsl & "\" & DGV_EQSL.Rows(e.RowIndex).Cells(0).Value
-                        OpenFile(Path)
-                    End If
+                    Dim Path As String = ScanFolder & "_" & folder_qsl & "\" & DGV_EQSL.Rows(e.RowIndex).Cells(0).Value
+                    OpenFile(Path)
                 End If
             End If
         End If
@@ -149,10 +137,8 @@ Public Class QSO_FileMgmt
         If e.RowIndex > -1 Then
             If e.ColumnIndex < 1 Then
                 If Not Dgv_QSL.Rows(e.RowIndex).Cells(1).ReadOnly Then
-                    If Dgv_QSL.Rows(e.RowIndex).Cells(1).ReadOnly = False Then
-                        Dim Path As String = directory & "\" & Dgv_QSL.Rows(e.RowIndex).Cells(0).Value
-                        OpenFile(Path)
-                    End If
+                    Dim Path As String = directory & "\" & Dgv_QSL.Rows(e.RowIndex).Cells(0).Value
+                    OpenFile(Path)
                 End If
             End If
         End If
@@ -241,7 +227,7 @@ Public Class QSO_FileMgmt
             Dim myStream As System.IO.Stream
             myStream = OFD.OpenFile
             myStream.Close()
-            TxtSourceFolder.Text = OFD.FileName.ToString
+            TxtSourceFolder.Text = OFD.FileName
 
             If TxtSourceFolder.Text <> "" Then
                 TxtSourceFolder.Visible = True
@@ -258,17 +244,15 @@ Public Class QSO_FileMgmt
                     myStream.Close()
                 End If
             End Try
-            Dim supply_upload As Boolean = 1
-
         End If
 
     End Sub
 
     Private Sub copy_upload()
-        Dim OFD_ = System.IO.Path.GetFileName(OFD.FileName)
+        Dim fileName = System.IO.Path.GetFileName(OFD.FileName)
         ' The upload goes into the master card folder under the picked file's own name. An
         ' existing file of that name raises the overwrite prompt.
-        Dim Path = directory & "\" & OFD_
+        Dim Path = directory & "\" & fileName
         If My.Computer.FileSystem.FileExists(TxtSourceFolder.Text) Then
             FileIO.FileSystem.CopyFile(TxtSourceFolder.Text, Path, FileIO.UIOption.AllDialogs, FileIO.UICancelOption.DoNothing)
         End If
