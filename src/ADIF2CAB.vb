@@ -50,45 +50,27 @@ Public Class ADIF2CAB
     ''' </summary>
     Private Sub read_cab()
 
-        Dim tr0 As String
         Dim i_file As System.IO.StreamReader = My.Computer.FileSystem.OpenTextFileReader("CAB.txt")
 
         ' ReadLine returns Nothing past the end of the file, so a short file leaves the remaining
         ' fields empty.
-        tr0 = i_file.ReadLine()
-        TxtClub.Text = tr0
-        tr0 = i_file.ReadLine()
-        TxtName.Text = tr0
-        tr0 = i_file.ReadLine()
-        TxtEmail.Text = tr0
-        tr0 = i_file.ReadLine()
-        TxtAddress1.Text = tr0
-        tr0 = i_file.ReadLine()
-        TxtAddress2.Text = tr0
-        tr0 = i_file.ReadLine()
-        TxtAddress3.Text = tr0
-        tr0 = i_file.ReadLine()
-        TxtOperators.Text = tr0
-        tr0 = i_file.ReadLine()
-        TxtSoapBox.Text = tr0
-        tr0 = i_file.ReadLine()
-        CboContest.Text = tr0
-        tr0 = i_file.ReadLine()
-        CboCategoryOperator.Text = tr0
-        tr0 = i_file.ReadLine()
-        CboCategoryBand.Text = tr0
-        tr0 = i_file.ReadLine()
-        CboCategoryMode.Text = tr0
-        tr0 = i_file.ReadLine()
-        CboCategoryPower.Text = tr0
-        tr0 = i_file.ReadLine()
-        CboCategoryTransmitter.Text = tr0
-        tr0 = i_file.ReadLine()
-        CboCategoryStation.Text = tr0
-        tr0 = i_file.ReadLine()
-        CboCategoryAssisted.Text = tr0
-        tr0 = i_file.ReadLine()
-        CboLocation.Text = tr0
+        TxtClub.Text = i_file.ReadLine()
+        TxtName.Text = i_file.ReadLine()
+        TxtEmail.Text = i_file.ReadLine()
+        TxtAddress1.Text = i_file.ReadLine()
+        TxtAddress2.Text = i_file.ReadLine()
+        TxtAddress3.Text = i_file.ReadLine()
+        TxtOperators.Text = i_file.ReadLine()
+        TxtSoapBox.Text = i_file.ReadLine()
+        CboContest.Text = i_file.ReadLine()
+        CboCategoryOperator.Text = i_file.ReadLine()
+        CboCategoryBand.Text = i_file.ReadLine()
+        CboCategoryMode.Text = i_file.ReadLine()
+        CboCategoryPower.Text = i_file.ReadLine()
+        CboCategoryTransmitter.Text = i_file.ReadLine()
+        CboCategoryStation.Text = i_file.ReadLine()
+        CboCategoryAssisted.Text = i_file.ReadLine()
+        CboLocation.Text = i_file.ReadLine()
         i_file.Close()
     End Sub
     Private Sub write_cab()
