@@ -37,7 +37,6 @@ Module QSO_Module
     Public qrz_open As Boolean
     Public Sub FillListView(ByRef lvList As System.Windows.Forms.ListView, ByRef myData As SQLite.SQLiteDataReader)
         Dim oListItem As ListViewItem
-        Dim sKey As String
         record_number = 0
         num_field = myData.FieldCount
         ReDim field_name(num_field)
@@ -48,8 +47,7 @@ Module QSO_Module
         While myData.Read
             record_number = record_number + 1
             oListItem = New ListViewItem
-            sKey = IIf(myData.IsDBNull(0), "", myData.GetValue(0))
-            oListItem.Text = sKey
+            oListItem.Text = IIf(myData.IsDBNull(0), "", myData.GetValue(0))
             For i = 1 To myData.FieldCount - 1
                 If myData.IsDBNull(i) Then
                     oListItem.SubItems.Add("")
@@ -135,15 +133,13 @@ Module QSO_Module
         myCommand = myCommand & "@host_name, 'AppPribadi.exe') "
         myCommand = myCommand & "ON CONFLICT DO UPDATE SET date_out = '" & Format(DateTime.Now, "yyyy.MM.dd HH:mm:ss") & "'"
 
-        Dim i As Integer
-
         sqlConnection1.Open()
 
         Dim cmd As New SQLiteCommand(myCommand, sqlConnection1)
         cmd.Parameters.AddWithValue("@date_in", WriteLog)
         cmd.Parameters.AddWithValue("@ip_address", ExternalIP)
         cmd.Parameters.AddWithValue("@host_name", System.Net.Dns.GetHostName())
-        i = cmd.ExecuteNonQuery
+        cmd.ExecuteNonQuery()
         sqlConnection1.Close()
 
     End Sub
@@ -224,7 +220,7 @@ Module QSO_Module
 
     End Function
     Public Function Open_QRZ()
-        'Get QRZ r001 user and pass -----------------------------------------------
+        'Get QRZ user and pass -----------------------------------------------
         Dim LinkQSL As String = "https://qsl.example/operator"
         ' Create a request using a URL that can receive a post. 
         Dim request_User_login As System.Net.WebRequest = System.Net.WebRequest.Create(LinkQSL & "/qrz.txt")
@@ -287,7 +283,7 @@ Module QSO_Module
         Return qrz_key
     End Function
 
-#Region "B E H A V I O U R"
+#Region "Uploads"
 
     Public Function Upload_hrdlog(ByVal QSOAdif As String)
         Dim application_data As String
@@ -296,8 +292,7 @@ Module QSO_Module
         End If
 
         'Hrdlog
-        Dim key As String = key_hrdlog
-        application_data = "Callsign=" & my_call & "&Code=" & key & "&App=" & app_version & "&ADIFData=" & QSOAdif
+        application_data = "Callsign=" & my_call & "&Code=" & key_hrdlog & "&App=" & app_version & "&ADIFData=" & QSOAdif
 
         ' Create a request using a URL that can receive a post. 
         Dim request As System.Net.WebRequest = System.Net.WebRequest.Create("http://robot.hrdlog.net/newentry.aspx")
