@@ -11,7 +11,7 @@ Public Class Login
 
 
         Dim lastUpdated As String = File.GetLastWriteTime("iLog.exe").ToString("yyyyMMddHHmm")
-        LblBuild.Text = Format(lastUpdated, "")
+        LblBuild.Text = lastUpdated
 
         ' Must run after the build stamp is set, because the online version is compared against
         ' this label.

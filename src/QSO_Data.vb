@@ -56,8 +56,8 @@ Friend Class QSO_Data
         TxtMyGrid.Text = my_grid
         LblMyCallsign.Text = my_call.ToUpper
         RtbKegiatan.Text = my_kegiatan
-        LblDatabase.Text = If(State = 0, "Add Data", "Edit Data")
-        LblQSO_id.Text = If(State = 0, "* New Data *", "")
+        LblDatabase.Text = If(State = FormState.adStateAddMode, "Add Data", "Edit Data")
+        LblQSO_id.Text = If(State = FormState.adStateAddMode, "* New Data *", "")
         cnQSO = New SQLiteConnection
         CboMode.DropDownStyle = ComboBoxStyle.DropDownList
         CboPropMode.DropDownStyle = ComboBoxStyle.DropDownList
